@@ -22,8 +22,8 @@
 static const int32_t step[4] = { 7, -3, 11, -5 };
 
 static int opened;
-static int32_t counter[4], pos[4], posLatch[4];
-static uint32_t timeBase, time, timeLatch;
+static int32_t pos[4], posLatch[4];
+static uint32_t time, timeLatch;
 static uint8_t latched;
 
 static int check(int numero)
@@ -49,8 +49,8 @@ int TCUSB4I_OpenN(int numero, uint32_t sn)
     if (sn != strtoul(plugged, NULL, 10))
         return BAD_SN;
     for (i = 0; i < 4; i++)
-        counter[i] = pos[i] = posLatch[i] = 0;
-    timeBase = time = timeLatch = 0;
+        pos[i] = posLatch[i] = 0;
+    time = timeLatch = 0;
     latched = 0;
     opened = 1;
     return DONE;
@@ -69,12 +69,9 @@ int TCUSB4I_Refresh(int numero)
     int i, err = check(numero);
     if (err != DONE)
         return err;
-    for (i = 0; i < 4; i++) {
-        counter[i] += step[i];
-        pos[i] = counter[i];
-    }
-    timeBase += TIME_PER_READ;
-    time = timeBase;
+    for (i = 0; i < 4; i++)
+        pos[i] += step[i];
+    time += TIME_PER_READ;
     return DONE;
 }
 
@@ -94,8 +91,8 @@ int TCUSB4I_Latch(int numero)
     if (err != DONE)
         return err;
     for (i = 0; i < 4; i++)
-        posLatch[i] = counter[i];
-    timeLatch = timeBase;
+        posLatch[i] = pos[i];
+    timeLatch = time;
     latched = 1;
     return DONE;
 }
@@ -119,7 +116,7 @@ int TCUSB4I_RAZPos(int numero, int voies)
         return err;
     for (i = 0; i < 4; i++)
         if (voies & (1 << i))
-            counter[i] = pos[i] = 0;
+            pos[i] = 0;
     return DONE;
 }
 

@@ -25,7 +25,7 @@ Public Class FrmTCUSB4ITests
 
     Private Sub OpenModule(sn As String)
         Find("TextBoxSN").Text = sn
-        CType(Find("buttonOpen"), Button).PerformClick()
+        Click("buttonOpen")
     End Sub
 
     Private Sub Click(name As String)
