@@ -12,8 +12,13 @@ Public Class FrmTCUSB4I
         Dim VersFirm As Byte = 0
 
         ' The text is converted to UInt32 implicitly. Empty, non-numeric, negative or too-large
-        ' text throws InvalidCastException or OverflowException before the open is tried.
-        sn = TextBoxSN.Text
+        ' text is reported as an incorrect serial number, and the open is not tried.
+        Try
+            sn = TextBoxSN.Text
+        Catch ex As Exception
+            MessageBox.Show("Numero de serie incorrect")
+            Exit Sub
+        End Try
         err = TCUSB4I.TCUSB4I_OpenN(numero, sn)
         If err = 0 Then ' if success open module
             ModuleOpened = True

@@ -52,8 +52,9 @@ Public Class FrmTCUSB4ITests
         Assert.False(Find("buttonOpen").Enabled)
     End Sub
 
-    <Fact>
-    Public Sub WrongSerialNumberShowsMessageAndClosesForm()
+    ' Opens with the given serial number and closes the message box that it shows; returns whether
+    ' one was shown.
+    Private Function OpenModuleShowsMessage(sn As String) As Boolean
         Dim dismissed = False
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick,
@@ -67,15 +68,23 @@ Public Class FrmTCUSB4ITests
                 Next
             End Sub
         closer.Start()
-        OpenModule("4321")
-        closer.Stop()
-        Assert.True(dismissed)
+        Try
+            OpenModule(sn)
+        Finally
+            closer.Stop()
+        End Try
+        Return dismissed
+    End Function
+
+    <Fact>
+    Public Sub WrongSerialNumberShowsMessageAndClosesForm()
+        Assert.True(OpenModuleShowsMessage("4321"))
         Assert.True(form.IsDisposed)
     End Sub
 
     <Fact>
-    Public Sub EmptySerialNumberIsNotTried()
-        Assert.Throws(Of InvalidCastException)(Sub() OpenModule(""))
+    Public Sub EmptySerialNumberShowsMessageAndIsNotTried()
+        Assert.True(OpenModuleShowsMessage(""))
         Assert.False(form.IsDisposed)
         Assert.True(Find("buttonOpen").Enabled)
     End Sub
