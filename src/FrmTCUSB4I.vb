@@ -25,9 +25,8 @@ Public Class FrmTCUSB4I
             ' The serial number is padded to 8 digits, so 1234 shows as "SN: 00001234". Longer
             ' numbers are not cut.
             labelSN.Text = "SN: " + sn.ToString("00000000")
-            ' Every call on this form passes module 1 directly, so it only matches while numero
-            ' stays 1.
-            TCUSB4I.TCUSB4I_Refresh(1)
+            ' The other handlers pass module 1 directly, so they only match while numero stays 1.
+            TCUSB4I.TCUSB4I_Refresh(numero)
             err = TCUSB4I.TCUSB4I_Version(numero, VersFirm, Vers)
             labelVersion.Text = "Version DLL: " + Vers.ToString + " Version Firmware: " + VersFirm.ToString
             ' The timer starts only after a successful open, and the button is disabled so the
